@@ -29,6 +29,10 @@ Partial Public Class NormalForm
         ' Tab切替ボタンのアサイン
         Me.tsbNormal.TabControl = Me.tcNormal
 
+        ' While the flag is 1, the selection changes of the scene and unit lists store nothing, so
+        ' SelectRefUnitNo can select the stored unit, as in UpdateTargetData.
+        _updateFlag = 1
+
         ' 表示シーンのコンボボックス用のリスト作成
         Call MakeSceneList()
 
@@ -37,6 +41,8 @@ Partial Public Class NormalForm
 
         ' 基準ユニットNoを選択 
         Call SelectRefUnitNo()
+
+        _updateFlag = 0
 
         ' 表示データ更新
         Call RefreshData()

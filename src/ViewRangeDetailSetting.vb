@@ -99,7 +99,7 @@ Public Class ViewRangeDetailSetting
 
         ' Rebinds the combo to the shown data number's entry, so it must run before anything reads
         ' or writes that entry.
-        ucbUnitNoDetection.DataIdent = "UnitNoDetection" & dispDataNo
+        ucbUnitNoDetection.DataIdent = "unitNoDetection" & dispDataNo
         Dim detUnitNo As Integer = CInt(Me.UnitDataN("imageUnitNo" & dispDataNo))
 
         If CInt(Me.UnitDataN("exeFlag" & dispDataNo)) = OFF_ Then

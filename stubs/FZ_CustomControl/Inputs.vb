@@ -273,8 +273,8 @@ Namespace FZ_CustomControl
     Public Class LimitBox
         Inherits Panel
 
-        Private ReadOnly _low As New NumericBox With {.Dock = DockStyle.Left}
-        Private ReadOnly _upp As New NumericBox With {.Dock = DockStyle.Right}
+        Private ReadOnly _low As New NumericBox With {.Name = "Low", .Dock = DockStyle.Left}
+        Private ReadOnly _upp As New NumericBox With {.Name = "Upp", .Dock = DockStyle.Right}
 
         Public Event ValueChangedLow As EventHandler
         Public Event ValueChangedUpp As EventHandler
@@ -413,7 +413,7 @@ Namespace FZ_CustomControl
         Implements IDataBound
 
         Private ReadOnly _caption As New Label With {.Dock = DockStyle.Left, .AutoSize = True}
-        Private ReadOnly _expression As New TextBox With {.Dock = DockStyle.Fill}
+        Private ReadOnly _expression As New TextBox With {.Name = "Expression", .Dock = DockStyle.Fill}
         Private _dataIdent As String = ""
         Private _showing As Boolean
 
