@@ -64,15 +64,27 @@ Friend Module Dialog
         box.Text = text
     End Sub
 
-    ''' <summary>Runs answer once the next modal dialog or menu is up, on the UI thread.</summary>
-    Public Sub WhenModal(ByVal answer As Action)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   timer.Stop()
-                                   timer.Dispose()
-                                   answer()
-                               End Sub
-        timer.Start()
+    ''' <summary>Right-clicks the control, as the mouse does.</summary>
+    Public Sub RightClick(ByVal target As Control)
+        Dim onMouseClick As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        onMouseClick.Invoke(target, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>Clicks an item of the shown context menu: the item runs and the menu closes.</summary>
+    Public Sub ClickMenuItem(ByVal menu As ContextMenu, ByVal item As MenuItem)
+        item.PerformClick()
+        ' Mono's menu tracker closes the menu on a mouse click; the click comes from code here.
+        Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim tracker As Object = GetType(Menu).GetProperty("Tracker", Hidden).GetValue(menu)
+        tracker.GetType().GetMethod("Deactivate", Hidden).Invoke(tracker, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Runs answer on the UI thread once the next modal dialog or menu is up: it is queued as a
+    ''' message, which the modal loop dispatches.
+    ''' </summary>
+    Public Sub WhenModal(ByVal owner As Control, ByVal answer As Action)
+        owner.BeginInvoke(answer)
     End Sub
 
 End Module

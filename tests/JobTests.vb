@@ -48,4 +48,115 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub J4_PositionRowsShowAndStoreTheirSettings()
+        Using form As NormalForm = Dialog.Open("imageUnitNo1=2", "exeFlag1=1", "imageUnitNo2=9",
+                                               "errorCenter_0=0.1", "errorCenter_1=0.2", "errorCenter_2=0.7")
+            form.tcNormal.SelectedIndex = 1
+            Dim rows As ListView.ListViewItemCollection = form.listPosXY.Items
+            Assert.Equal({"0.", "1.camera0", "X0", "Y0", "J0", "0.0000", "1.0000"}, rows(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))
+            Assert.Equal("*2.camera1", rows(1).SubItems(1).Text)
+            Assert.Equal("なし", rows(2).SubItems(1).Text)
+            Assert.Equal(-1.0, form.UnitDataN("imageUnitNo2"))
+            Assert.Equal("0.200000", form.lblErrorEvaluation.Text)
+
+            rows(2).Checked = True
+            Assert.Equal(1.0, form.UnitDataN("exeFlag2"))
+            Assert.Equal("0.700000", form.lblErrorEvaluation.Text)
+
+            rows(2).Focused = True
+            rows(2).Selected = True
+            Assert.Equal("X2", form.calPosX.CalculateStr)
+            Assert.True(form.calPosX.Enabled)
+            Dialog.Type(form.calPosX, "U1.X", "Expression")
+            Assert.Equal("U1.X", form.UnitDataS("expCameraX2"))
+            Assert.Equal("U1.X", rows(2).SubItems(2).Text)
+            form.unitCmbUnitNo.SelectedItem = "1.camera0"
+            Assert.Equal(1.0, form.UnitDataN("imageUnitNo2"))
+            Assert.Equal("1.camera0", rows(2).SubItems(1).Text)
+            Dialog.Type(form.lmtJudgeCondition, "0.5", "Low")
+            Assert.Equal(0.5, form.UnitDataN("lowerJudgeSampling2"))
+            Assert.Equal("0.5000", rows(2).SubItems(5).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J5_RightClickOnRowJumpsToItsParameter()
+        Using form As NormalForm = Dialog.Open()
+            form.tcNormal.SelectedIndex = 1
+            form.listPosXY.Items(3).Selected = True
+            Dim printed As New StringWriter()
+            Dim console As TextWriter = System.Console.Out
+            System.Console.SetOut(printed)
+            Try
+                Dim menuItems As String() = Nothing
+                Dialog.WhenModal(form, Sub()
+                                     menuItems = form.ContextParamName.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text).ToArray()
+                                     Dialog.ClickMenuItem(form.ContextParamName, form.paramName)
+                                 End Sub)
+                Dialog.RightClick(form.listPosXY)
+                Assert.Equal({"exeFlag3"}, menuItems)
+            Finally
+                System.Console.SetOut(console)
+            End Try
+            Assert.Contains("JumpToParameterList exeFlag3", printed.ToString())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J6_SamplingSettingsShowAndStoreTheUsersChange()
+        Using form As NormalForm = Dialog.Open("moveX=12.5", "rotEndCondition=1", "errorCalMax=20",
+                                               "trapezoidalCorrectFlag=1", "axisCorrectU=2", "currentPosX=U0.X")
+            form.tcNormal.SelectedIndex = 2
+            Assert.Equal(12.5, form.valMoveX.Value)
+            Assert.True(form.rdoConvergence.Checked)
+            Assert.Equal(20.0, form.lmtErrorCalNum.UppValue)
+            Assert.True(form.chkTrapezoidal.Checked)
+            Assert.Equal(2, form.cmbAxisCorrectU.SelectedIndex)
+            Assert.Equal("U0.X", form.calCurrentAxisX1.CalculateStr)
+
+            Dialog.Type(form.valMoveX, "7.5")
+            Dialog.Type(form.lmtErrorCalNum, "15", "Upp")
+            form.rdoDivisionPoint.Checked = True
+            form.chkTrapezoidal.Checked = False
+            form.cmbAxisCorrectU.SelectedIndex = 5
+            Dialog.Type(form.calCurrentAxisX1, "U0.X+1", "Expression")
+            Assert.Equal(7.5, form.UnitDataN("moveX"))
+            Assert.Equal(15.0, form.UnitDataN("errorCalMax"))
+            Assert.Equal(0.0, form.UnitDataN("rotEndCondition"))
+            Assert.False(form.lmtErrorCalNum.Enabled)
+            Assert.Equal(0.0, form.UnitDataN("trapezoidalCorrectFlag"))
+            Assert.Equal(5.0, form.UnitDataN("axisCorrectU"))
+            Assert.Equal("U0.X+1", form.UnitDataS("currentPosX"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J7_ViewRangeSettingTypeAndDetailDialog()
+        Using form As NormalForm = Dialog.Open("lowerRange=10", "upperRange=90")
+            form.tcNormal.SelectedIndex = 2
+            Assert.Equal(10.0, form.valViewRange.LowValue)
+            form.rdoFigSet.Checked = True
+            Assert.Equal(1.0, form.UnitDataN("rangeSettingType"))
+            Assert.False(form.valViewRange.Visible)
+            Assert.Equal("図形設定", form.btnDetailSetting.Text)
+            form.rdoNumSet.Checked = True
+            Assert.Equal(0.0, form.UnitDataN("rangeSettingType"))
+            Assert.True(form.valViewRange.Visible)
+            Assert.Equal("詳細設定", form.btnDetailSetting.Text)
+
+            Dim detailUnit As Integer = -1
+            Dialog.WhenModal(form, Sub()
+                                       Dim detail As ViewRangeDetailSetting = form.OwnedForms.OfType(Of ViewRangeDetailSetting)().Single()
+                                       detailUnit = detail.unitNo
+                                       Dialog.Type(detail.limViewRange, "30", "Low")
+                                       detail.btnOK.PerformClick()
+                                   End Sub)
+            form.btnDetailSetting.PerformClick()
+            Assert.Equal(Dialog.CalibUnit, detailUnit)
+            Assert.Equal(30.0, form.UnitDataN("lowerRange"))
+            Assert.Equal(30.0, form.valViewRange.LowValue)
+        End Using
+    End Sub
+
 End Class
