@@ -159,4 +159,45 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub J8_ViewRangeDetailShowsDataNumberAndCancelRestores()
+        Using form As NormalForm = Dialog.Open("exeFlag1=1", "imageUnitNo1=2", "expCameraX1=U1.X+U1.Y+U1.X+U1.Y+U1.X",
+                                               "checkRangeFlag=-1", "unitNoDetection1=1", "rangeSettingType=1", "figure 1 1 10,20,30,40")
+            Using detail As New ViewRangeDetailSetting With {.Owner = form}
+                detail.Show()
+                Dialog.Type(detail.valDipDataNo, "1")
+                Assert.Equal(1.0, form.UnitDataN("dispDataNo"))
+                Assert.Equal("U1.X+U1.Y+U1.X+U1.Y+...", detail.lblPosXVal.Text)
+                Assert.Equal("*2.camera1", detail.lblUnitVal.Text)
+                Assert.Equal("1.camera0", detail.ucbUnitNoDetection.SelectedItem)
+                Assert.Equal("サンプリングに失敗する可能性があります。", detail.lblMessage1.Text)
+                Assert.True(detail.lblMessage2.Visible)
+
+                detail.ucbUnitNoDetection.SelectedItem = "3.robot"
+                Dialog.Type(detail.limViewRange, "20", "Low")
+                detail.figsetArea.Checked = True
+                Assert.False(detail.grpViewRange.Enabled)
+                Assert.Equal(110000, detail.imgMain.subNo)
+                form.SetUnitFigure(1, {5, 6})
+                detail.figsetArea.Checked = False
+                Assert.True(detail.grpViewRange.Enabled)
+                Assert.Equal(110003, detail.imgMain.subNo)
+                detail.chkInputImage.Checked = True
+                Assert.Equal(3.0, form.UnitDataN("unitNoDetection1"))
+                Assert.Equal(20.0, form.UnitDataN("lowerRange"))
+                Assert.Equal(1.0, form.UnitDataN("dispImageRangeSetting"))
+
+                detail.btnCancel.PerformClick()
+                Assert.Equal(0.0, form.UnitDataN("dispDataNo"))
+                Assert.Equal(1.0, form.UnitDataN("unitNoDetection1"))
+                Assert.Equal(10.0, form.UnitDataN("lowerRange"))
+                Assert.Equal(0.0, form.UnitDataN("dispImageRangeSetting"))
+                Dim kind As Integer
+                Dim figure As Integer() = Nothing
+                form.GetUnitFigure(1, kind, figure)
+                Assert.Equal({10, 20, 30, 40}, figure)
+            End Using
+        End Using
+    End Sub
+
 End Class
