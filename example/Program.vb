@@ -2,7 +2,7 @@
 ' current scene and, on OK, saves the scene file with the unit's changed data. On Cancel the
 ' host discards the dialog's changes and the file stays as it was.
 ' Usage: Example.exe <scene file> <unit number>
-Module Program
+Public Module Program
 
     <STAThread>
     Sub Main(ByVal args As String())

@@ -87,4 +87,10 @@ Friend Module Dialog
         owner.BeginInvoke(answer)
     End Sub
 
+    ''' <summary>Clicks the button of the shown message box that carries the text.</summary>
+    Public Sub AnswerMessage(ByVal buttonText As String)
+        Dim box As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = "MessageBoxForm")
+        box.Controls.OfType(Of Button)().Single(Function(b) b.Text = buttonText).PerformClick()
+    End Sub
+
 End Module

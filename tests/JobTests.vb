@@ -200,4 +200,111 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub J9_CalibrationResultsOfTheChosenDataNumber()
+        Using form As NormalForm = Dialog.Open("machineType=0", "paraRowNum=2", "paraColNum=2", "checkCalibrationData=2",
+                                               "calibParamA_1=2", "scaleX_1=1.5", "errorCenter_1=0.3", "maxDeflectionX_1=0.2",
+                                               "calibParamFirstA_1=3", "stdFirstDistanceX_1=10", "paraFirstDistanceX00_1=2.5",
+                                               "paraFirstCameraX00_1=100")
+            form.tcNormal.SelectedIndex = 3
+            Assert.False(form.lblAlreadyEdit.Visible)
+            Dialog.Type(form.valDataNo, "1")
+            Assert.Equal("2.000000", form.lblDataA.Text)
+            Assert.Equal("1.500000", form.lblDataScaleX.Text)
+            Assert.Equal("---", form.lblDataErrorCenter.Text)
+            Assert.Equal("0.200000", form.lblMaxDeflectionXVal.Text)
+            Assert.Equal("3.000000", form.lblDataAFirst.Text)
+            Assert.True(form.lblAlreadyEdit.Visible)
+            Dim rows As ListView.ListViewItemCollection = form.lstSamplingData.Items
+            Assert.Equal({"標準位置", "初回平行移動位置1", "初回平行移動位置2", "平行移動位置1", "平行移動位置2", "平行移動位置3", "平行移動位置4"},
+                         rows.Cast(Of ListViewItem)().Select(Function(r) r.SubItems(1).Text))
+            Assert.Equal({"1.", "初回平行移動位置1", "", "12.5000", "0.0000", "0.0000", "", "100.0000", "0.0000"},
+                         rows(1).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J10_ManualEditAsksThenEditsParameters()
+        Using form As NormalForm = Dialog.Open("calibParamA_0=1", "scaleX_0=1")
+            form.tcNormal.SelectedIndex = 3
+            Dialog.WhenModal(form, Sub() Dialog.AnswerMessage("No"))
+            form.btnEdit.PerformClick()
+            Assert.Equal("直接編集有効", form.btnEdit.Text)
+            Assert.True(form.lblDataA.Visible)
+            Assert.False(form.numA.Visible)
+
+            Dialog.WhenModal(form, Sub() Dialog.AnswerMessage("Yes"))
+            form.btnEdit.PerformClick()
+            Assert.Equal("直接編集無効", form.btnEdit.Text)
+            Assert.False(form.lblDataA.Visible)
+            Assert.True(form.numA.Visible)
+            form.UnitDataN("scaleX_0") = 3
+            Dialog.Type(form.numA, "2.5")
+            Assert.Equal(2.5, form.UnitDataN("calibParamA_0"))
+            Assert.Equal("3.000000", form.lblDataScaleX.Text)
+
+            form.btnEdit.PerformClick()
+            Assert.True(form.lblDataA.Visible)
+            Assert.Equal("2.500000", form.lblDataA.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J11_ClearingTheStepCounter()
+        Using form As NormalForm = Dialog.Open("calibStepKind=5", "calibStepNo=2", "paraRowNum=2", "paraColNum=2")
+            form.tcNormal.SelectedIndex = 3
+            form.UnitDataN("paraRowNum") = 3
+            form.btnStepCounterClear.PerformClick()
+            Assert.Equal(1.0, form.UnitDataN("clearStepCounter"))
+            Assert.Equal(1.0, form.UnitDataN("clearSamplingData"))
+            Assert.Equal(15, form.lstSamplingData.Items.Count)
+            Assert.Equal("次回計測対象：標準位置", form.lblScheduleDisplay.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J12_HostRefreshRereadsTheUnitData()
+        Using form As NormalForm = Dialog.Open("unitNo=3", "inputAssignment=exeFlag2:U9.X")
+            form.tcNormal.SelectedIndex = 3
+            Dialog.Type(form.valDataNo, "1")
+            form.UnitDataN("calibParamA_1") = 4
+            form.UnitDataN("paraColNum") = 1
+            Assert.Equal(0, form.UpdateTargetData())
+            Assert.Equal(0, form.cmbSceneNo.SelectedIndex)
+            Assert.Equal("*3.ロボットデータ", form.cmbUnitNo.SelectedItem)
+            Assert.Equal(3.0, form.UnitDataN("unitNo"))
+            Assert.Equal("4.000000", form.lblDataA.Text)
+            Assert.Equal(Color.Cyan, form.listPosXY.Items(2).BackColor)
+            Assert.NotEqual(Color.Cyan, form.listPosXY.Items(1).BackColor)
+
+            form.UnitDataN("editableData") = 0
+            form.UpdateTargetData()
+            Assert.True(form.listPosXY.Items.Cast(Of ListViewItem)().All(Function(row) row.BackColor = Color.Gold))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J13_OkKeepsAndCancelDiscardsTheChanges()
+        Dim path As String = Dialog.WriteScene({})
+        Dim original As String = File.ReadAllText(path)
+        Using queue As New Control()
+            queue.CreateControl()
+            For Each button As String In {"btnCancel", "btnOK"}
+                Dim result As DialogResult
+                Dialog.WhenModal(queue, Sub()
+                                            Dim form As NormalForm = Application.OpenForms.OfType(Of NormalForm)().Single()
+                                            AddHandler form.FormClosed, Sub() result = form.DialogResult
+                                            form.tcNormal.SelectedIndex = 2
+                                            Assert.Same(form.tabMenu2, form.btnOK.Parent)
+                                            Dialog.Type(form.valMoveX, "7.5")
+                                            DirectCast(form.tabMenu2.Controls(button), Button).PerformClick()
+                                        End Sub)
+                Example.Program.Main({path, Dialog.CalibUnit.ToString()})
+                Assert.Equal(If(button = "btnOK", DialogResult.OK, DialogResult.Cancel), result)
+                Assert.Equal(button = "btnCancel", File.ReadAllText(path) = original)
+            Next
+        End Using
+        Assert.Contains("moveX=7.5", File.ReadAllText(path))
+    End Sub
+
 End Class
