@@ -35,7 +35,7 @@ Friend Module Dialog
     ''' <summary>
     ''' Scene 0 "main": 0 StageData, 1 and 2 image units (2 disabled), 3 RobotData (disabled) and the
     ''' calibration unit 4 with BaseData followed by the given entries; scene 1 "second": 0 RobotData,
-    ''' 1 StageData.
+    ''' 1 StageData; scene 2 "third": an image unit alone.
     ''' </summary>
     Public Function WriteScene(ByVal data As String()) As String
         Dim path As String = System.IO.Path.GetTempFileName()
@@ -44,7 +44,7 @@ Friend Module Dialog
             "unit CameraImageInput camera1", "disabled", "unit RobotData robot", "disabled", "unit AlignmentCalibration calib"}
         lines.AddRange(BaseData())
         lines.AddRange(data)
-        lines.AddRange({"scene second", "unit RobotData robot2", "unit StageData stage2"})
+        lines.AddRange({"scene second", "unit RobotData robot2", "unit StageData stage2", "scene third", "unit CameraImageInput camera2"})
         File.WriteAllLines(path, lines)
         Return path
     End Function
@@ -56,6 +56,11 @@ Friend Module Dialog
         form.unitNo = CalibUnit
         form.Show()
         Return form
+    End Function
+
+    ''' <summary>The control of the form named so.</summary>
+    Public Function Find(ByVal form As Form, ByVal name As String) As Control
+        Return form.Controls.Find(name, True).Single()
     End Function
 
     ''' <summary>Types text into the number or text box (of a LimitBox or CalculationBox: the part named).</summary>

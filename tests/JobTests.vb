@@ -13,7 +13,7 @@ Public Class JobTests
         Using form As New NormalForm()
             form.unitNo = Dialog.CalibUnit
             form.Show()
-            Assert.Equal({"現在のシーン", "0.main", "1.second"}, form.cmbSceneNo.Items.Cast(Of String)())
+            Assert.Equal({"現在のシーン", "0.main", "1.second", "2.third"}, form.cmbSceneNo.Items.Cast(Of String)())
             Assert.Equal(0, form.cmbSceneNo.SelectedIndex)
             Assert.Equal({"0.ステージデータ", "*3.ロボットデータ"}, form.cmbUnitNo.Items.Cast(Of String)())
             Assert.Equal("*3.ロボットデータ", form.cmbUnitNo.SelectedItem)
