@@ -29,12 +29,13 @@ Namespace FZ_CustomControl
         Public Property ZoomRate As Double
     End Class
 
-    ''' <summary>The zoom and move tools of an image view: an empty tool strip.</summary>
+    ''' <summary>The zoom and move tools of an image view: an empty tool strip where it is placed.</summary>
     Public Class SetupImageWindowToolStrip
         Inherits ToolStrip
 
         Public Sub New()
             MyBase.New()
+            Dock = DockStyle.None
         End Sub
 
         Public Property DataIdent As String = ""
