@@ -75,6 +75,13 @@ Namespace FZ_CustomControl
             Return If(control.UnitNo >= 0, control.UnitNo, form.unitNo)
         End Function
 
+        ''' <summary>Sets a control's DataIdent; a changed ident shows the entry stored under it.</summary>
+        Public Sub ChangeIdent(ByVal control As IDataBound, ByRef dataIdent As String, ByVal value As String)
+            If value = dataIdent Then Return
+            dataIdent = value
+            control.LoadData()
+        End Sub
+
         ''' <summary>Reads the stored entry; False where the control is unbound or nothing is stored.</summary>
         Public Function TryRead(ByVal control As IDataBound, ByVal ident As String, ByRef value As String) As Boolean
             Dim unitNo As Integer = BoundUnit(control, ident)

@@ -14,9 +14,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 

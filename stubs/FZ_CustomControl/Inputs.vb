@@ -19,9 +19,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 
@@ -60,9 +58,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 
@@ -101,9 +97,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 
@@ -145,9 +139,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 
@@ -214,9 +206,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 
@@ -430,9 +420,7 @@ Namespace FZ_CustomControl
                 Return _dataIdent
             End Get
             Set(ByVal value As String)
-                If value = _dataIdent Then Return
-                _dataIdent = value
-                LoadData()
+                ChangeIdent(Me, _dataIdent, value)
             End Set
         End Property
 
