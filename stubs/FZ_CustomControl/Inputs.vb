@@ -171,10 +171,12 @@ Namespace FZ_CustomControl
                 _unitNos.Add(-1)
             End If
             Dim unitNo As Integer = 0
-            Do While FZ_FormBase.FZ_FormBase.FindUnit(SceneNo, unitNo) IsNot Nothing
-                Items.Add(unitNo.ToString() & "." & FZ_FormBase.FZ_FormBase.FindUnit(SceneNo, unitNo).Title)
+            Dim unit As FZ_FormBase.FZ_FormBase.SceneUnit = FZ_FormBase.FZ_FormBase.FindUnit(SceneNo, unitNo)
+            Do While unit IsNot Nothing
+                Items.Add(unitNo.ToString() & "." & unit.Title)
                 _unitNos.Add(unitNo)
                 unitNo += 1
+                unit = FZ_FormBase.FZ_FormBase.FindUnit(SceneNo, unitNo)
             Loop
             SelectedIndex = _unitNos.IndexOf(CInt(ToNumber(stored)))
             _loading = False
