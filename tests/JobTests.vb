@@ -91,9 +91,9 @@ Public Class JobTests
             Try
                 Dim menuItems As String() = Nothing
                 Dialog.WhenModal(form, Sub()
-                                     menuItems = form.ContextParamName.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text).ToArray()
-                                     Dialog.ClickMenuItem(form.ContextParamName, form.paramName)
-                                 End Sub)
+                                           menuItems = form.ContextParamName.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text).ToArray()
+                                           Dialog.ClickMenuItem(form.ContextParamName, form.paramName)
+                                       End Sub)
                 Dialog.RightClick(form.listPosXY)
                 Assert.Equal({"exeFlag3"}, menuItems)
             Finally
