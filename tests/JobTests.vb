@@ -220,13 +220,19 @@ Public Class JobTests
                          rows.Cast(Of ListViewItem)().Select(Function(r) r.SubItems(1).Text))
             Assert.Equal({"1.", "初回平行移動位置1", "", "12.5000", "0.0000", "0.0000", "", "100.0000", "0.0000"},
                          rows(1).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))
+            ' Data number 2: the unit holds no entries for it.
+            Dialog.Type(form.valDataNo, "2")
+            Assert.Equal("0.000000", form.lblDataA.Text)
+            Assert.Equal("0.000000", form.numA.Text)
         End Using
     End Sub
 
     <Fact>
     Public Sub J10_ManualEditAsksThenEditsParameters()
-        Using form As NormalForm = Dialog.Open("calibParamA_0=1", "scaleX_0=1")
+        Using form As NormalForm = Dialog.Open("calibParamA_0=1", "calibParamB_0=0.5")
             form.tcNormal.SelectedIndex = 3
+            ' Data number 1: the unit holds no entries for it.
+            Dialog.Type(form.valDataNo, "1")
             Dialog.WhenModal(form, Sub() Dialog.AnswerMessage("No"))
             form.btnEdit.PerformClick()
             Assert.Equal("直接編集有効", form.btnEdit.Text)
@@ -238,14 +244,17 @@ Public Class JobTests
             Assert.Equal("直接編集無効", form.btnEdit.Text)
             Assert.False(form.lblDataA.Visible)
             Assert.True(form.numA.Visible)
-            form.UnitDataN("scaleX_0") = 3
+            Assert.Equal("0.000000", form.numB.Text)
+            form.UnitDataN("scaleX_1") = 3
             Dialog.Type(form.numA, "2.5")
-            Assert.Equal(2.5, form.UnitDataN("calibParamA_0"))
+            Assert.Equal(2.5, form.UnitDataN("calibParamA_1"))
+            Assert.Equal(1.0, form.UnitDataN("calibParamA_0"))
             Assert.Equal("3.000000", form.lblDataScaleX.Text)
 
             form.btnEdit.PerformClick()
             Assert.True(form.lblDataA.Visible)
             Assert.Equal("2.500000", form.lblDataA.Text)
+            Assert.Equal("0.000000", form.lblDataB.Text)
         End Using
     End Sub
 

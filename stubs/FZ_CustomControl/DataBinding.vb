@@ -82,10 +82,15 @@ Namespace FZ_CustomControl
             control.LoadData()
         End Sub
 
-        ''' <summary>Reads the stored entry; False where the control is unbound or nothing is stored.</summary>
+        ''' <summary>
+        ''' Reads the entry as the host answers it: the stored text, or "" (a number: 0) where the unit
+        ''' holds none; False where the control is unbound.
+        ''' </summary>
         Public Function TryRead(ByVal control As IDataBound, ByVal ident As String, ByRef value As String) As Boolean
             Dim unitNo As Integer = BoundUnit(control, ident)
-            Return unitNo >= 0 AndAlso FZ_FormBase.FZ_FormBase.ReadUnitData(unitNo, ident, value)
+            If unitNo < 0 Then Return False
+            If Not FZ_FormBase.FZ_FormBase.ReadUnitData(unitNo, ident, value) Then value = ""
+            Return True
         End Function
 
         Public Sub Write(ByVal control As IDataBound, ByVal ident As String, ByVal value As String)

@@ -2,7 +2,7 @@
 ' button and tab switch controls, as plain Windows Forms controls.
 Namespace FZ_CustomControl
 
-    ''' <summary>A label; bound to an entry, it shows the stored text.</summary>
+    ''' <summary>A label; bound to an entry, it shows the stored text, or its caption where none is stored.</summary>
     Public Class LabelEx
         Inherits Label
         Implements IDataBound
@@ -28,7 +28,7 @@ Namespace FZ_CustomControl
 
         Friend Sub LoadData() Implements IDataBound.LoadData
             Dim value As String = Nothing
-            If TryRead(Me, DataIdent, value) Then Text = value
+            If TryRead(Me, DataIdent, value) AndAlso value <> "" Then Text = value
         End Sub
     End Class
 

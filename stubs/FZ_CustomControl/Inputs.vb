@@ -1,7 +1,8 @@
 ' Stand-in for the sensor maker's control library FZ_CustomControl: its input controls, as plain
-' Windows Forms controls bound to an entry of their unit's data. Each shows the stored entry when
-' its form loads and when its DataIdent changes, without a change event, and stores the user's
-' change before it raises its change event. A value set from code raises no change event either.
+' Windows Forms controls bound to an entry of their unit's data. Each shows the entry as the host
+' answers it (0 or "" where the unit holds none) when its form loads and when its DataIdent
+' changes, without a change event, and stores the user's change before it raises its change
+' event. A value set from code raises no change event either.
 Imports System.Globalization
 
 Namespace FZ_CustomControl
