@@ -179,7 +179,7 @@ Namespace FZ_FormBase
             Return If(FindUnit(-1, unitNo) IsNot Nothing, 1, 0)
         End Function
 
-        Public Sub GetUnitData(ByVal unitNo As Integer, ByVal ident As String, ByRef value As String)
+        Public Shared Sub GetUnitData(ByVal unitNo As Integer, ByVal ident As String, ByRef value As String)
             If Not ReadUnitData(unitNo, ident, value) Then value = ""
         End Sub
 

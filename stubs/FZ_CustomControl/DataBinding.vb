@@ -89,7 +89,7 @@ Namespace FZ_CustomControl
         Public Function TryRead(ByVal control As IDataBound, ByVal ident As String, ByRef value As String) As Boolean
             Dim unitNo As Integer = BoundUnit(control, ident)
             If unitNo < 0 Then Return False
-            If Not FZ_FormBase.FZ_FormBase.ReadUnitData(unitNo, ident, value) Then value = ""
+            FZ_FormBase.FZ_FormBase.GetUnitData(unitNo, ident, value)
             Return True
         End Function
 
