@@ -192,7 +192,7 @@ Partial Public Class NormalForm
         'calCurrentAxisTheta8
         '
         Me.calCurrentAxisTheta8.CalculateStr = ""
-        Me.calCurrentAxisTheta8.DataIdent = "currentPosY"
+        Me.calCurrentAxisTheta8.DataIdent = "currentPosTheta"
         Me.calCurrentAxisTheta8.DataType = FZ_CustomControl.DATATYPE.Dbl
         Me.calCurrentAxisTheta8.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.calCurrentAxisTheta8.Location = New System.Drawing.Point(155, 60)

@@ -414,6 +414,7 @@ Partial Public Class NormalForm
         detailForm.Owner = Me
         ' The dialog is modal, so lowerRange and upperRange are reread only after it closes.
         detailForm.ShowDialog()
+        detailForm.Dispose()
         valViewRange.LowValue = get_UnitDataN("lowerRange")
         valViewRange.UppValue = get_UnitDataN("upperRange")
     End Sub

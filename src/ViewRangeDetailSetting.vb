@@ -323,9 +323,9 @@ Public Class ViewRangeDetailSetting
             ' for example data number 3 gives 100000 + 3 * 10000 = 130000.
             imgMain.subNo = CInt(SUBNO_ORIGINAL_DATANO + CDbl(dataNo) * MEASURENO)
         Else
-            ' Outside figure editing both sub-number offsets are added, so data number 3 gives
-            ' 130000 + 1 + 2 = 130003.
-            imgMain.subNo = CInt(SUBNO_ORIGINAL_DATANO + CDbl(dataNo) * MEASURENO + SUBNO_ORIGINAL_VIEWRANGEMEASUREIMAGE + SUBNO_ORIGINAL_VIEWRANGEFIGURE)
+            ' Outside figure editing the input-image check chooses the measurement image or the
+            ' figure, so data number 3 gives 130000 + 1 = 130001 or 130000 + 2 = 130002.
+            imgMain.subNo = CInt(SUBNO_ORIGINAL_DATANO + CDbl(dataNo) * MEASURENO + If(chkInputImage.Checked, SUBNO_ORIGINAL_VIEWRANGEMEASUREIMAGE, SUBNO_ORIGINAL_VIEWRANGEFIGURE))
         End If
 
     End Sub

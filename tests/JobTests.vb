@@ -181,8 +181,9 @@ Public Class JobTests
                 form.SetUnitFigure(1, {5, 6})
                 detail.figsetArea.Checked = False
                 Assert.True(detail.grpViewRange.Enabled)
-                Assert.Equal(110003, detail.imgMain.subNo)
-                detail.chkInputImage.Checked = True
+                Assert.Equal(110002, detail.imgMain.subNo)
+                detail.chkInputImage.CheckState = CheckState.Checked
+                Assert.Equal(110001, detail.imgMain.subNo)
                 Assert.Equal(3.0, form.UnitDataN("unitNoDetection1"))
                 Assert.Equal(20.0, form.UnitDataN("lowerRange"))
                 Assert.Equal(1.0, form.UnitDataN("dispImageRangeSetting"))

@@ -56,6 +56,9 @@ Public Class ReferenceRuleTests
             Assert.Equal("U0.TH", form.calCurrentAxisTheta.CalculateStr)
             Assert.Equal("θ軸角度", form.calCurrentAxisTheta.Caption)
         End Using
+        Using form As NormalForm = Dialog.Open("machineType=5", "thetaType=2")
+            Assert.Equal("U0.TH", form.calCurrentAxisTheta8.CalculateStr)
+        End Using
     End Sub
 
     <Fact>
