@@ -22,7 +22,7 @@ Partial Public Class NormalForm
 
         ' Eight fixed rows, numbered "0." to "7.", are created once. Later code addresses them by
         ' index 0 to 7 and never adds or removes rows.
-        For nCount = 0 To 7
+        For nCount = 0 To CAMERA_MAX - 1
 
             Dim insert As New ListViewItem
             listPosXY.Items.Add(insert)
@@ -66,13 +66,13 @@ Partial Public Class NormalForm
         lblDataAngleXY.Text = UnitDataN("angleXY_0").ToString("0.000000")
 
         ' Only a stored value of exactly 1 counts as ON. Any other value shows OFF.
-        If UnitDataN("trapezoidalCorrect_0") = 1 Then
+        If UnitDataN("trapezoidalCorrect_0") = ON_ Then
             lblDataTrapezoidal.Text = GetText("lblCorrectON")
         Else
             lblDataTrapezoidal.Text = GetText("lblCorrectOFF")
         End If
 
-        If UnitDataN("distortionCorrect_0") = 1 Then
+        If UnitDataN("distortionCorrect_0") = ON_ Then
             lblDataDistortion.Text = GetText("lblCorrectON")
         Else
             lblDataDistortion.Text = GetText("lblCorrectOFF")
@@ -134,7 +134,7 @@ Partial Public Class NormalForm
 
         ' Each axis selector offers the choices 0 to 7, so a selected index equals the value
         ' shown.
-        For nCount = 0 To 7
+        For nCount = 0 To CAMERA_MAX - 1
             cmbAxisCorrectU.Items.Add(nCount.ToString)
             cmbAxisCorrectV.Items.Add(nCount.ToString)
             cmbAxisCorrectW.Items.Add(nCount.ToString)
@@ -166,7 +166,7 @@ Partial Public Class NormalForm
         Dim machineType As Integer = CInt(UnitDataN("machineType"))
         ' The rotation mode choices are disabled when samplingType is 1 or machineType is 5 or 6.
         ' Every other combination enables them.
-        If CInt(UnitDataN("samplingType")) = 1 Or machineType = 5 Or machineType = 6 Then
+        If CInt(UnitDataN("samplingType")) = 1 Or machineType = STAGE_XTH Or machineType = STAGE_THX Then
             rdoRotOnly.Enabled = False
             rdoRotAndPara.Enabled = False
         Else
@@ -176,23 +176,23 @@ Partial Public Class NormalForm
 
         ' For machineTypes 5, 6 and 7, only one deflection value is shown. A moveAxis of 0 blanks
         ' Y, and any other value blanks X.
-        If machineType = 5 Or machineType = 6 Or machineType = 7 Then
+        If machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY Then
 
             Dim moveAxis As Integer = CInt(UnitDataN("moveAxis"))
-            If moveAxis = 0 Then
+            If moveAxis = MOVEAXIS_X Then
                 lblMaxDeflectionYVal.Text = GetText("NoValue")
             Else
                 lblMaxDeflectionXVal.Text = GetText("NoValue")
             End If
 
             ' MachineType 7 also shows no centre error. MachineType 0 does the same below.
-            If machineType = 7 Then
+            If machineType = STAGE_XORY Then
                 lblDataErrorCenter.Text = GetText("NoValue")
             End If
 
         End If
 
-        If machineType = 0 Then
+        If machineType = STAGE_XY Then
             lblDataErrorCenter.Text = GetText("NoValue")
         End If
 
@@ -227,9 +227,9 @@ Partial Public Class NormalForm
         Dim maxErrCenter As Double
         maxErrCenter = 0
 
-        For nCount As Integer = 0 To 7
+        For nCount As Integer = 0 To CAMERA_MAX - 1
 
-            If 1 = UnitDataN("exeFlag" & nCount.ToString) Then
+            If ON_ = UnitDataN("exeFlag" & nCount.ToString) Then
 
                 Dim errCenter As Double
                 errCenter = UnitDataN("errorCenter_" & nCount.ToString)
@@ -288,7 +288,7 @@ Partial Public Class NormalForm
 
         ' The loop index reaches every row, so listPosXY must already hold eight rows, as created
         ' in InitControl. Rows whose exeFlag variable is set are drawn cyan.
-        For nCol = 0 To 7
+        For nCol = 0 To CAMERA_MAX - 1
             If isVariableSet("exeFlag" & nCol.ToString) Then
                 Me.listPosXY.Items(nCol).UseItemStyleForSubItems = False
                 Me.listPosXY.Items(nCol).BackColor = Color.Cyan

@@ -95,9 +95,9 @@ Partial Public Class NormalForm
 
         ' 設定した値を保存
         If listPosXY.Items(e.Index).Checked Then
-            set_UnitDataN("exeFlag" & e.Index.ToString, 0)
+            set_UnitDataN("exeFlag" & e.Index.ToString, OFF_)
         Else
-            set_UnitDataN("exeFlag" & e.Index.ToString, 1)
+            set_UnitDataN("exeFlag" & e.Index.ToString, ON_)
         End If
 
         tag1 = CInt(Me.listIndexTarget)
@@ -128,7 +128,7 @@ Partial Public Class NormalForm
 
         ' There are always eight positions, 0 to 7, matching the suffixes on exeFlag, imageUnitNo
         ' and the judge keys.
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To CAMERA_MAX - 1
             Dim imageUnitNo As Integer
             Dim item As New ListViewItem()
             listPosXY.Items.Add(item)
@@ -159,7 +159,7 @@ Partial Public Class NormalForm
             item.SubItems.Add(get_UnitDataN("upperJudgeSampling" & i).ToString("0.0000"))
 
             ' Only 0 means unchecked, and any other stored value checks the row.
-            If get_UnitDataN("exeFlag" & i.ToString()) = 0 Then
+            If get_UnitDataN("exeFlag" & i.ToString()) = OFF_ Then
                 listPosXY.Items(i).Checked = False
             Else
                 listPosXY.Items(i).Checked = True
@@ -219,7 +219,7 @@ Partial Public Class NormalForm
         If unitIdent = STAGEDATA_NAME Then
             stageType = CInt(get_UnitDataN("machineType"))
             Select Case stageType
-                Case 0
+                Case STAGE_XY
                     ' The height must be set before the groups below are placed, because they sit
                     ' 5 px under its bottom edge. With a top of 10 and a height of 200, they go at
                     ' Y 215.
@@ -232,7 +232,7 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 1, 2
+                Case STAGE_XYTH, STAGE_THXY
                     Dim thetaType As Integer = CInt(get_UnitDataN("thetaType"))
                     grpCurrentSettingXYT.Visible = True
                     grpCurrentSettingXYT.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
@@ -253,7 +253,7 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 3
+                Case STAGE_UVW
                     grpCurrentSettingUVW.Visible = True
                     grpCurrentSettingUVW.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
                     If CInt(get_UnitDataN("samplingType")) = 1 Then
@@ -263,7 +263,7 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 4
+                Case STAGE_UVWR
                     grpCurrentSettingUVWR.Visible = True
                     grpCurrentSettingUVWR.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
                     If CInt(get_UnitDataN("samplingType")) = 1 Then
@@ -273,21 +273,21 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 5, 6
+                Case STAGE_XTH, STAGE_THX
                     Dim thetaType As Integer = CInt(get_UnitDataN("thetaType"))
                     Dim moveAxis As Integer = CInt(get_UnitDataN("moveAxis"))
                     grpCurrentSettingXT.Visible = True
                     grpCurrentSettingXT.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
                     ' These labels are not reset above, so a moveAxis other than 0 or 1 keeps
                     ' whatever visibility an earlier call left.
-                    If moveAxis = 0 Then
+                    If moveAxis = MOVEAXIS_X Then
                         lblCurrentAxisX8.Visible = True
                         calCurrentAxisX8.Visible = True
                         lblCurrentAxisY8.Visible = False
                         calCurrentAxisY8.Visible = False
                         valMoveY.Enabled = False
                         valDivRowNum.Enabled = False
-                    ElseIf moveAxis = 1 Then
+                    ElseIf moveAxis = MOVEAXIS_Y Then
                         lblCurrentAxisY8.Visible = True
                         calCurrentAxisY8.Visible = True
                         lblCurrentAxisX8.Visible = False
@@ -309,19 +309,19 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 7
+                Case STAGE_XORY
                     Dim moveAxis As Integer = CInt(get_UnitDataN("moveAxis"))
                     grpThisCalibSetting.Height = PARA_HEIGHT
                     grpCurrentSettingXorY.Visible = True
                     grpCurrentSettingXorY.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
-                    If moveAxis = 0 Then
+                    If moveAxis = MOVEAXIS_X Then
                         lblCurrentAxisXorYX.Visible = True
                         calCurrentAxisXorYX.Visible = True
                         lblCurrentAxisXorYY.Visible = False
                         calCurrentAxisXorYY.Visible = False
                         valMoveY.Enabled = False
                         valDivRowNum.Enabled = False
-                    ElseIf moveAxis = 1 Then
+                    ElseIf moveAxis = MOVEAXIS_Y Then
                         lblCurrentAxisXorYY.Visible = True
                         calCurrentAxisXorYY.Visible = True
                         lblCurrentAxisXorYX.Visible = False
@@ -341,7 +341,7 @@ Partial Public Class NormalForm
         ElseIf unitIdent = ROBOTDATA_NAME Then
             robotType = CInt(get_UnitDataN("machineType"))
             Select Case robotType
-                Case 0
+                Case ROBOT_XYZ
                     grpThisCalibSetting.Height = PARA_HEIGHT
                     grpCurrentSettingXY.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
                     grpCurrentSettingXY.Visible = True
@@ -351,7 +351,7 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 1
+                Case ROBOT_XYZR
                     grpCurrentSettingXYT.Visible = True
                     grpCurrentSettingXYT.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
                     calCurrentAxisTheta.DataIdent = "currentPosTheta"
@@ -367,7 +367,7 @@ Partial Public Class NormalForm
                     grpEndPos.Visible = True
                     grpEndPos.Location = New System.Drawing.Point(387, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
 
-                Case 2
+                Case ROBOT_XYZWPR
                     grpCurrentSettingXYZWPR.Visible = True
                     grpCurrentSettingXYZWPR.Location = New System.Drawing.Point(13, grpThisCalibSetting.Location.Y + grpThisCalibSetting.Height + 5)
                     If CInt(get_UnitDataN("samplingType")) = 1 Then
@@ -387,7 +387,7 @@ Partial Public Class NormalForm
         Dim machineType As Integer = CInt(get_UnitDataN("machineType"))
         ' Rotation modes are available only with every-data sampling and never for machine types 5
         ' or 6, the same rule that ParameterRefresh applies.
-        If Not rdoEveryData.Checked Or machineType = 5 Or machineType = 6 Then
+        If Not rdoEveryData.Checked Or machineType = STAGE_XTH Or machineType = STAGE_THX Then
             rdoRotOnly.Enabled = False
             rdoRotAndPara.Enabled = False
         Else
@@ -421,7 +421,7 @@ Partial Public Class NormalForm
 
 
     Private Sub RefreshRangeSetType()
-        If get_UnitDataN("rangeSettingType") = 0 Then
+        If get_UnitDataN("rangeSettingType") = NUM_SET Then
             lblViewRange.Visible = True
             valViewRange.Visible = True
             ' The else branch does not hide this button, so it stays visible and only its text

@@ -76,11 +76,11 @@ Partial Public Class NormalForm
             axisAngleR = UnitDataN("axisAngleR")
             machineType = UnitDataN("machineType")
             Select Case machineType
-                Case 0
+                Case STAGE_XY
                     ' grpDataXY is the anchor that the other groups are moved onto, so it needs no
                     ' relocation.
                     grpDataXY.Visible = True
-                Case 1
+                Case STAGE_XYTH
                     ' A thetaType other than 0 or 1 leaves every group hidden. Only thetaType 1
                     ' shows the centre-position distance.
                     Select Case CInt(UnitDataN("thetaType"))
@@ -101,7 +101,7 @@ Partial Public Class NormalForm
                             lblMoveAxisXYL.Text = Me.getCamMoveAxis()
                     End Select
 
-                Case 2
+                Case STAGE_THXY
                     Select Case CInt(UnitDataN("thetaType"))
                         Case 0
                             lblStageXYT.Text = GetText("lblTHXYStage")
@@ -118,7 +118,7 @@ Partial Public Class NormalForm
                             lblMoveAxisXYL.Text = Me.getCamMoveAxis()
                     End Select
 
-                Case 3
+                Case STAGE_UVW
                     ' Types 3 and 4 show the same per-axis values. Type 4 adds the R axis, and
                     ' type 3 has no R labels.
                     lblRotUVW.Text = rotPolarVal
@@ -142,7 +142,7 @@ Partial Public Class NormalForm
                     lblSliderYesOrNoUvw.Text = sliderType
                     grpDataUVW.Location = grpDataXY.Location
                     grpDataUVW.Visible = True
-                Case 4
+                Case STAGE_UVWR
                     lblRotUVWR.Text = rotPolarVal
                     lblAxisKindU2.Text = axisKindU
                     lblAxisKindV2.Text = axisKindV
@@ -169,7 +169,7 @@ Partial Public Class NormalForm
                     lblSliderYesOrNoUvwr.Text = sliderType
                     grpDataUVWR.Location = grpDataXY.Location
                     grpDataUVWR.Visible = True
-                Case 5
+                Case STAGE_XTH
                     ' Types 5 and 6 fill the same XT and XL groups and labels. Only the stage
                     ' caption text differs between them.
                     Dim moveAxis As Integer
@@ -184,12 +184,12 @@ Partial Public Class NormalForm
                             ' A moveAxis or coordinate value other than 0 or 1 leaves the label
                             ' with whatever text it held before.
                             Select Case moveAxis
-                                Case 0 : lblMoveAxis8.Text = GetText("lblMoveAxisX")
-                                Case 1 : lblMoveAxis8.Text = GetText("lblMoveAxisY")
+                                Case MOVEAXIS_X : lblMoveAxis8.Text = GetText("lblMoveAxisX")
+                                Case MOVEAXIS_Y : lblMoveAxis8.Text = GetText("lblMoveAxisY")
                             End Select
                             Select Case coordinate
-                                Case 0 : lblXthCoordinateValue.Text = GetText("lblCoordinateL")
-                                Case 1 : lblXthCoordinateValue.Text = GetText("lblCoordinateR")
+                                Case COORDINATE_L : lblXthCoordinateValue.Text = GetText("lblCoordinateL")
+                                Case COORDINATE_R : lblXthCoordinateValue.Text = GetText("lblCoordinateR")
                             End Select
                             grpDataXT.Location = grpDataXY.Location
                             grpDataXT.Visible = True
@@ -199,19 +199,19 @@ Partial Public Class NormalForm
                             lblStageXL.Text = GetText("lblXTHStage")
                             lblRotXL.Text = rotPolarVal
                             Select Case moveAxis
-                                Case 0 : lblMoveAxis7.Text = GetText("lblMoveAxisX")
-                                Case 1 : lblMoveAxis7.Text = GetText("lblMoveAxisY")
+                                Case MOVEAXIS_X : lblMoveAxis7.Text = GetText("lblMoveAxisX")
+                                Case MOVEAXIS_Y : lblMoveAxis7.Text = GetText("lblMoveAxisY")
                             End Select
                             Select Case coordinate
-                                Case 0 : lblXLCoordinateValue.Text = GetText("lblCoordinateL")
-                                Case 1 : lblXLCoordinateValue.Text = GetText("lblCoordinateR")
+                                Case COORDINATE_L : lblXLCoordinateValue.Text = GetText("lblCoordinateL")
+                                Case COORDINATE_R : lblXLCoordinateValue.Text = GetText("lblCoordinateR")
                             End Select
                             lblDist7.Text = centerPositionDist.ToString("0.000000")
                             grpDataXL.Location = grpDataXY.Location
                             grpDataXL.Visible = True
                             lblMoveAxisXL.Text = Me.getCamMoveAxis()
                     End Select
-                Case 6
+                Case STAGE_THX
                     Dim moveAxis As Integer
                     Dim coordinate As Integer
                     Dim thetaType As Integer = UnitDataN("thetaType")
@@ -222,12 +222,12 @@ Partial Public Class NormalForm
                             lblStageXT.Text = GetText("lblTHXStage")
                             lblRotXT.Text = rotPolarVal
                             Select Case moveAxis
-                                Case 0 : lblMoveAxis8.Text = GetText("lblMoveAxisX")
-                                Case 1 : lblMoveAxis8.Text = GetText("lblMoveAxisY")
+                                Case MOVEAXIS_X : lblMoveAxis8.Text = GetText("lblMoveAxisX")
+                                Case MOVEAXIS_Y : lblMoveAxis8.Text = GetText("lblMoveAxisY")
                             End Select
                             Select Case coordinate
-                                Case 0 : lblXthCoordinateValue.Text = GetText("lblCoordinateL")
-                                Case 1 : lblXthCoordinateValue.Text = GetText("lblCoordinateR")
+                                Case COORDINATE_L : lblXthCoordinateValue.Text = GetText("lblCoordinateL")
+                                Case COORDINATE_R : lblXthCoordinateValue.Text = GetText("lblCoordinateR")
                             End Select
                             grpDataXT.Location = grpDataXY.Location
                             grpDataXT.Visible = True
@@ -237,31 +237,31 @@ Partial Public Class NormalForm
                             lblStageXL.Text = GetText("lblTHXStage")
                             lblRotXL.Text = rotPolarVal
                             Select Case moveAxis
-                                Case 0 : lblMoveAxis7.Text = GetText("lblMoveAxisX")
-                                Case 1 : lblMoveAxis7.Text = GetText("lblMoveAxisY")
+                                Case MOVEAXIS_X : lblMoveAxis7.Text = GetText("lblMoveAxisX")
+                                Case MOVEAXIS_Y : lblMoveAxis7.Text = GetText("lblMoveAxisY")
                             End Select
                             Select Case coordinate
-                                Case 0 : lblXLCoordinateValue.Text = GetText("lblCoordinateL")
-                                Case 1 : lblXLCoordinateValue.Text = GetText("lblCoordinateR")
+                                Case COORDINATE_L : lblXLCoordinateValue.Text = GetText("lblCoordinateL")
+                                Case COORDINATE_R : lblXLCoordinateValue.Text = GetText("lblCoordinateR")
                             End Select
                             lblDist7.Text = centerPositionDist.ToString("0.000000")
                             grpDataXL.Location = grpDataXY.Location
                             grpDataXL.Visible = True
                             lblMoveAxisXL.Text = Me.getCamMoveAxis()
                     End Select
-                Case 7
+                Case STAGE_XORY
                     Dim moveAxis As Integer
                     Dim coordinate As Integer
                     moveAxis = UnitDataN("moveAxis")
                     Select Case moveAxis
-                        Case 0 : lblMoveAxisXorY.Text = GetText("lblMoveAxisX")
-                        Case 1 : lblMoveAxisXorY.Text = GetText("lblMoveAxisY")
+                        Case MOVEAXIS_X : lblMoveAxisXorY.Text = GetText("lblMoveAxisX")
+                        Case MOVEAXIS_Y : lblMoveAxisXorY.Text = GetText("lblMoveAxisY")
                     End Select
 
                     coordinate = UnitDataN("coordinate")
                     Select Case coordinate
-                        Case 0 : lblXorYCoordinateValue.Text = GetText("lblCoordinateL")
-                        Case 1 : lblXorYCoordinateValue.Text = GetText("lblCoordinateR")
+                        Case COORDINATE_L : lblXorYCoordinateValue.Text = GetText("lblCoordinateL")
+                        Case COORDINATE_R : lblXorYCoordinateValue.Text = GetText("lblCoordinateR")
                     End Select
                     grpDataXorY.Location = grpDataXY.Location
                     grpDataXorY.Visible = True
@@ -275,19 +275,19 @@ Partial Public Class NormalForm
             rotPolarVal = getRotPolarVal(UnitDataN("rotationPolarValue"))
             Dim robotControlType As Integer = UnitDataN("robotControlType")
             Select Case machineType
-                Case 0
+                Case ROBOT_XYZ
                     grpDataXYZ.Location = grpDataXY.Location
                     grpDataXYZ.Visible = True
-                Case 1
+                Case ROBOT_XYZR
                     lblRotXYZR.Text = rotPolarVal
                     Dim robotApplicationMode As Integer = UnitDataN("robotApplicationMode")
                     Select Case robotApplicationMode
-                        Case 0
+                        Case APP_GRIP_CORRECT
                             grpGripCorrectParamXYZR.Visible = True
                             lblMoveAxisXYZR.Text = Me.getCamMoveAxis()
-                            If robotControlType = 0 Then
+                            If robotControlType = FIXED_POSITION Then
                                 lblRobotCtrlSetting.Text = GetText("lblFixedPos")
-                            ElseIf robotControlType = 1 Then
+                            ElseIf robotControlType = MEASURE_POSITION Then
                                 lblRobotCtrlSetting.Text = GetText("lblMeasPos")
                             End If
                             ' The group is resized to end 8 pixels below whichever parameter
@@ -295,12 +295,12 @@ Partial Public Class NormalForm
                             ' sub-groups are hidden and the height keeps its previous value.
                             grpDataXYZR.Height = grpGripCorrectParamXYZR.Location.Y + grpGripCorrectParamXYZR.Height + 8
                             grpPickPlaceParamXYZR.Visible = False
-                        Case 1
+                        Case APP_PICK_PLACE
                             grpPickPlaceParamXYZR.Visible = True
                             Dim cameraMount As Integer = UnitDataN("cameraMount")
-                            If cameraMount = 0 Then
+                            If cameraMount = CAMERA_MOUNT_FIX Then
                                 lblXYZRPPCameraMountSetting.Text = GetText("lblMountFixed")
-                            ElseIf cameraMount = 1 Then
+                            ElseIf cameraMount = CAMERA_MOUNT_ONHAND Then
                                 lblXYZRPPCameraMountSetting.Text = GetText("lblOnHand")
                             End If
                             ' The pick-and-place group takes the grip-correction group's position,
@@ -314,20 +314,20 @@ Partial Public Class NormalForm
                     End Select
                     grpDataXYZR.Location = grpDataXY.Location
                     grpDataXYZR.Visible = True
-                Case 2
+                Case ROBOT_XYZWPR
                     ' For robot type 2 the rotation direction is always shown as positive.
                     ' rotationPolarValue is not consulted here.
                     lblXYZWPRRot.Text = GetText("lblPositive")
                     Dim cameraMount As Integer = UnitDataN("cameraMount")
-                    If cameraMount = 0 Then
+                    If cameraMount = CAMERA_MOUNT_FIX Then
                         lblXYZWPRCameraMountSetting.Text = GetText("lblMountFixed")
-                    ElseIf cameraMount = 1 Then
+                    ElseIf cameraMount = CAMERA_MOUNT_ONHAND Then
                         lblXYZWPRCameraMountSetting.Text = GetText("lblOnHand")
                     End If
                     Dim poseRotationType As Integer = UnitDataN("poseRotationType")
-                    If poseRotationType = 0 Then
+                    If poseRotationType = POSE_EULER_ZYX Then
                         lblXYZWPRPoseRotationTypeSetting.Text = GetText("lblPoseRotationTypeZYX")
-                    ElseIf poseRotationType = 1 Then
+                    ElseIf poseRotationType = POSE_EULER_ZYZ Then
                         lblXYZWPRPoseRotationTypeSetting.Text = GetText("lblPoseRotationTypeZYZ")
                     End If
                     grpDataXYZWPR.Location = grpDataXY.Location
@@ -351,10 +351,10 @@ Partial Public Class NormalForm
     Private Sub ExpressionRefresh(ByVal unitIdent As String, ByVal stageType As Integer, ByVal robotType As Integer)
         If unitIdent = STAGEDATA_NAME Then
             Select Case stageType
-                Case 0
+                Case STAGE_XY
                     calCurrentAxisX2.CalculateStr = UnitDataS("currentPosX")
                     calCurrentAxisY2.CalculateStr = UnitDataS("currentPosY")
-                Case 1, 2
+                Case STAGE_XYTH, STAGE_THXY
                     Dim thetaType As Integer = UnitDataN("thetaType")
                     calCurrentAxisX1.CalculateStr = UnitDataS("currentPosX")
                     calCurrentAxisY1.CalculateStr = UnitDataS("currentPosY")
@@ -366,15 +366,15 @@ Partial Public Class NormalForm
                     ElseIf thetaType = 1 Then
                         calCurrentAxisTheta.CalculateStr = UnitDataS("currentPosLinearTheta")
                     End If
-                Case 3
+                Case STAGE_UVW
                     calCurrentAxisU2.CalculateStr = UnitDataS("currentPosU")
                     calCurrentAxisV2.CalculateStr = UnitDataS("currentPosV")
                     calCurrentAxisW2.CalculateStr = UnitDataS("currentPosW")
-                Case 4
+                Case STAGE_UVWR
                     calCurrentAxisU1.CalculateStr = UnitDataS("currentPosU")
                     calCurrentAxisV1.CalculateStr = UnitDataS("currentPosV")
                     calCurrentAxisW1.CalculateStr = UnitDataS("currentPosW")
-                Case 5, 6
+                Case STAGE_XTH, STAGE_THX
                     calCurrentAxisX8.CalculateStr = UnitDataS("currentPosX")
                     calCurrentAxisY8.CalculateStr = UnitDataS("currentPosY")
                     Dim thetaType As Integer = UnitDataN("thetaType")
@@ -383,16 +383,16 @@ Partial Public Class NormalForm
                     ElseIf thetaType = 1 Then
                         calCurrentAxisTheta8.CalculateStr = UnitDataS("currentPosLinearTheta")
                     End If
-                Case 7
+                Case STAGE_XORY
                     calCurrentAxisXorYX.CalculateStr = UnitDataS("currentPosX")
                     calCurrentAxisXorYY.CalculateStr = UnitDataS("currentPosY")
             End Select
         ElseIf unitIdent = ROBOTDATA_NAME Then
             Select Case robotType
-                Case 0
+                Case ROBOT_XYZ
                     calCurrentAxisX2.CalculateStr = UnitDataS("currentPosX")
                     calCurrentAxisY2.CalculateStr = UnitDataS("currentPosY")
-                Case 1
+                Case ROBOT_XYZR
                     calCurrentAxisX1.CalculateStr = UnitDataS("currentPosX")
                     calCurrentAxisY1.CalculateStr = UnitDataS("currentPosY")
                     calCurrentAxisTheta.CalculateStr = UnitDataS("currentPosTheta")
@@ -416,10 +416,10 @@ Partial Public Class NormalForm
         ' An axis kind outside 0 to 3 returns an empty string.
         getAxisKind = ""
         Select Case axisKind
-            Case 0 : getAxisKind = GetText("lblAxisXPositive")
-            Case 1 : getAxisKind = GetText("lblAxisXNegative")
-            Case 2 : getAxisKind = GetText("lblAxisYPositive")
-            Case 3 : getAxisKind = GetText("lblAxisYNegative")
+            Case X_POSITIVE : getAxisKind = GetText("lblAxisXPositive")
+            Case X_NEGATIVE : getAxisKind = GetText("lblAxisXNegative")
+            Case Y_POSITIVE : getAxisKind = GetText("lblAxisYPositive")
+            Case Y_NEGATIVE : getAxisKind = GetText("lblAxisYNegative")
         End Select
     End Function
 
@@ -430,8 +430,8 @@ Partial Public Class NormalForm
         ' Only +1 and -1 are mapped. Zero or any other value returns an empty string.
         getRotPolarVal = ""
         Select Case rotPolarValue
-            Case +1 : getRotPolarVal = GetText("lblPositive")
-            Case -1 : getRotPolarVal = GetText("lblNegative")
+            Case ROT_POSITIVE : getRotPolarVal = GetText("lblPositive")
+            Case ROT_NEGATIVE : getRotPolarVal = GetText("lblNegative")
         End Select
     End Function
 
@@ -444,8 +444,8 @@ Partial Public Class NormalForm
         ' For machine types 5 and 6 only the axis picked by moveAxis can be reported, so the other
         ' camera-move flag is cleared. With type 5, moveAxis 0 and both flags 1, Y is cleared and
         ' the X text is returned. A moveAxis other than 0 or 1 leaves both flags as read.
-        If ((machineType = 6) Or (machineType = 5)) And moveAxis = 0 Then camMoveAxisY = 0
-        If ((machineType = 6) Or (machineType = 5)) And moveAxis = 1 Then camMoveAxisX = 0
+        If ((machineType = STAGE_THX) Or (machineType = STAGE_XTH)) And moveAxis = MOVEAXIS_X Then camMoveAxisY = 0
+        If ((machineType = STAGE_THX) Or (machineType = STAGE_XTH)) And moveAxis = MOVEAXIS_Y Then camMoveAxisX = 0
 
         ' A flag counts as set only when it equals exactly 1. Any other value is treated as no
         ' movement on that axis.
@@ -545,19 +545,19 @@ Partial Public Class NormalForm
 
         ' For types other than 3 and 4, the Enabled state of the axis-correction combo boxes is
         ' left as it was.
-        If stageType = 3 Then
+        If stageType = STAGE_UVW Then
             cmbAxisCorrectU.Enabled = True
             cmbAxisCorrectV.Enabled = True
             cmbAxisCorrectW.Enabled = True
             cmbAxisCorrectR.Enabled = False
-        ElseIf stageType = 4 Then
+        ElseIf stageType = STAGE_UVWR Then
             cmbAxisCorrectU.Enabled = True
             cmbAxisCorrectV.Enabled = True
             cmbAxisCorrectW.Enabled = True
             cmbAxisCorrectR.Enabled = True
         End If
 
-        If (stageType = 3) Or (stageType = 4) Then
+        If (stageType = STAGE_UVW) Or (stageType = STAGE_UVWR) Then
             rdoParaCorrectON.Enabled = True
             rdoParaCorrectOFF.Enabled = True
             ' With axisCorrectFlg 0, correction stays selectable, but its dependent inputs are

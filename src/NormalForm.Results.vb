@@ -32,7 +32,7 @@ Partial Public Class NormalForm
 
         ' Machine types 0 and 7 give rotation 0. Any other type gives rotation 1, including -1,
         ' used when the referenced unit is neither stage nor robot data.
-        If (_machineType = 0 Or _machineType = 7) Then
+        If (_machineType = STAGE_XY Or _machineType = STAGE_XORY) Then
             rotation = 0  ' なし
         Else
             rotation = 1  ' あり
@@ -56,31 +56,31 @@ Partial Public Class NormalForm
         ' Kinds 4 and 5 depend on samplingType: 1 shows only the step number, 0 also shows the
         ' data number. Unlisted kinds, or kinds 4 and 5 with another samplingType, leave the
         ' previous text.
-        If nextStepKind = 0 Then
+        If nextStepKind = STEP_KIND.STEP_STANDARD Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextStdPosition")
-        ElseIf nextStepKind = 1 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_FIRST_PARALELL Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextFirstParaPosition") + nextStepNo.ToString()
-        ElseIf nextStepKind = 2 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_FIRST_ROTATION Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextFirstRotPosition") + nextStepNo.ToString()
-        ElseIf nextStepKind = 3 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_STANDARD_AGAIN Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("data") + nextDataNo.ToString() + " " + GetText("nextStdPosition")
-        ElseIf (nextStepKind = 4) And (samplingType = 1) Then
+        ElseIf (nextStepKind = STEP_KIND.STEP_PARALELL) And (samplingType = 1) Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextParaPosition") + nextStepNo.ToString()
-        ElseIf (nextStepKind = 5) And (samplingType = 1) Then
+        ElseIf (nextStepKind = STEP_KIND.STEP_ROTATION) And (samplingType = 1) Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextRotPosition") + nextStepNo.ToString()
-        ElseIf (nextStepKind = 4) And (samplingType = 0) Then
+        ElseIf (nextStepKind = STEP_KIND.STEP_PARALELL) And (samplingType = 0) Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("data") + nextDataNo.ToString() + " " + GetText("nextParaPosition") + nextStepNo.ToString()
-        ElseIf (nextStepKind = 5) And (samplingType = 0) Then
+        ElseIf (nextStepKind = STEP_KIND.STEP_ROTATION) And (samplingType = 0) Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("data") + nextDataNo.ToString() + " " + GetText("nextRotPosition") + nextStepNo.ToString()
-        ElseIf nextStepKind = 6 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_AXIS_U Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextAxisU") + nextStepNo.ToString()
-        ElseIf nextStepKind = 7 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_AXIS_V Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextAxisV") + nextStepNo.ToString()
-        ElseIf nextStepKind = 8 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_AXIS_W Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextAxisW") + nextStepNo.ToString()
-        ElseIf nextStepKind = 9 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_AXIS_R Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextAxisR") + nextStepNo.ToString()
-        ElseIf nextStepKind = 10 Or nextStepKind = -1 Then
+        ElseIf nextStepKind = STEP_KIND.STEP_FINISH Or nextStepKind = STEP_KIND.STEP_ERROR Then
             lblScheduleDisplay.Text = GetText("displaySchedule") + GetText("nextCalculationEnd")
         End If
     End Sub
@@ -157,11 +157,11 @@ Partial Public Class NormalForm
         '縦列又は横列ステージの時処理追加
         machineType = UnitDataN("machineType")
         moveAxis = UnitDataN("moveAxis")
-        If (machineType = 5 Or machineType = 6 Or machineType = 7) Then
-            If (moveAxis = 0) Then
+        If (machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) Then
+            If (moveAxis = MOVEAXIS_X) Then
                 '縦列ステージの時
                 lastParaNum = 1 * CInt(UnitDataN("paraColNum"))
-            ElseIf (moveAxis = 1) Then
+            ElseIf (moveAxis = MOVEAXIS_Y) Then
                 '横列ステージの時
                 lastParaNum = CInt(UnitDataN("paraRowNum")) * 1
             End If
@@ -176,7 +176,7 @@ Partial Public Class NormalForm
 
         rotCount = 2
         '縦列又は横列ステージの時処理追加
-        If (machineType = 5 Or machineType = 6 Or machineType = 7) Then
+        If (machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) Then
             ' Machine types 5, 6 and 7 take one first-parallel row instead of two.
             rotCount = 1
         End If
@@ -223,7 +223,7 @@ Partial Public Class NormalForm
                 samplingNo = i - 1
                 samplingNoTxt = samplingNo.ToString("00")
                 '縦列又は横列ステージの時処理追加
-                If ((machineType = 5 Or machineType = 6 Or machineType = 7) And (moveAxis = 1)) Then
+                If ((machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) And (moveAxis = MOVEAXIS_Y)) Then
                     ' For machine types 5, 6 and 7 moving on axis 1, the first-parallel number is
                     ' i instead of i - 1, so row 1 reads suffix "01" rather than "00".
                     samplingNoTxt = i.ToString("00")
@@ -451,12 +451,12 @@ Partial Public Class NormalForm
         lblDataAngleY.Text = UnitDataN("angleY_" + Index).ToString("0.000000")
         lblDataAngleXY.Text = UnitDataN("angleXY_" + Index).ToString("0.000000")
 
-        If UnitDataN("trapezoidalCorrect_" + Index) = 1 Then
+        If UnitDataN("trapezoidalCorrect_" + Index) = ON_ Then
             lblDataTrapezoidal.Text = GetText("lblCorrectON")
         Else
             lblDataTrapezoidal.Text = GetText("lblCorrectOFF")
         End If
-        If UnitDataN("distortionCorrect_" + Index) = 1 Then
+        If UnitDataN("distortionCorrect_" + Index) = ON_ Then
             lblDataDistortion.Text = GetText("lblCorrectON")
         Else
             lblDataDistortion.Text = GetText("lblCorrectOFF")
@@ -518,13 +518,13 @@ Partial Public Class NormalForm
         lblDataAngleY.Text = UnitDataN("angleY_" + Index).ToString("0.000000")
         lblDataAngleXY.Text = UnitDataN("angleXY_" + Index).ToString("0.000000")
 
-        If UnitDataN("trapezoidalCorrect_" + Index) = 1 Then
+        If UnitDataN("trapezoidalCorrect_" + Index) = ON_ Then
             lblDataTrapezoidal.Text = GetText("lblCorrectON")
         Else
             lblDataTrapezoidal.Text = GetText("lblCorrectOFF")
         End If
 
-        If UnitDataN("distortionCorrect_" + Index) = 1 Then
+        If UnitDataN("distortionCorrect_" + Index) = ON_ Then
             lblDataDistortion.Text = GetText("lblCorrectON")
         Else
             lblDataDistortion.Text = GetText("lblCorrectOFF")
@@ -539,22 +539,22 @@ Partial Public Class NormalForm
         machineType = UnitDataN("machineType")
         ' These overrides come after the value fills. A column stage (moveAxis 0) shows NoValue
         ' for Y deflection, a row stage for X, and types 7 and 0 show NoValue for center error.
-        If (machineType = 5 Or machineType = 6 Or machineType = 7) Then
+        If (machineType = STAGE_XTH Or machineType = STAGE_THX Or machineType = STAGE_XORY) Then
             Dim moveAxis As Integer
             moveAxis = UnitDataN("moveAxis")
-            If (moveAxis = 0) Then
+            If (moveAxis = MOVEAXIS_X) Then
                 '縦列ステージの時
                 lblMaxDeflectionYVal.Text = GetText("NoValue")
             Else
                 '横列ステージの時
                 lblMaxDeflectionXVal.Text = GetText("NoValue")
             End If
-            If (machineType = 7) Then
+            If (machineType = STAGE_XORY) Then
                 lblDataErrorCenter.Text = GetText("NoValue")
             End If
         End If
 
-        If (machineType = 0) Then 'カメラXY
+        If (machineType = STAGE_XY) Then 'カメラXY
             lblDataErrorCenter.Text = GetText("NoValue")
         End If
 

@@ -179,7 +179,7 @@ Public Class ViewRangeDetailSetting
 
         '本設定/図形登録による設定のグループ表示切り替え
 
-        If Me.UnitDataN("rangeSettingType") = 0 Then
+        If Me.UnitDataN("rangeSettingType") = NUM_SET Then
             ' Both panels sit at the same position. Type 0 shows the range slider and any other
             ' value shows the figure control.
             Me.grpThisCalibSetting.Visible = True
