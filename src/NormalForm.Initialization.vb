@@ -201,9 +201,7 @@ Partial Public Class NormalForm
 
         ' The displayed value is the worst centre error across all executed slots, not just slot
         ' 0.
-        Dim errvar As Double
-        errvar = getErrorEvaluation()
-        lblErrorEvaluation.Text = errvar.ToString("0.000000")
+        lblErrorEvaluation.Text = getErrorEvaluation().ToString("0.000000")
 
         ' DropDownList stops free text being typed into the combo boxes, so the selection is
         ' always one of the listed items.
@@ -316,7 +314,7 @@ Partial Public Class NormalForm
     ''' A sceneNo of -1 uses the identifier lookup without a scene argument. Any other sceneNo
     ''' passes the scene explicitly.
     ''' </summary>
-    Private Function GetrefUnitIdent() As String
+    Private Function GetRefUnitIdent() As String
         Dim refsceneNo As Integer
         Dim refUnitNo As Integer
 

@@ -31,14 +31,14 @@ Partial Public Class NormalForm
 
 
     'リスト選択時に右クリックなら、関連付けを行われているパラメータメニューを表示する。
-    Private Sub listPosXY_Click(ByVal sender As System.Object, ByVal e1 As System.Windows.Forms.MouseEventArgs) Handles listPosXY.MouseClick
+    Private Sub listPosXY_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles listPosXY.MouseClick
         ' The menu is offered only when calibTargetSetting or allEditable is in the editable list.
         ' Both checks always run because And does not short-circuit.
         If (isEditableParam("calibTargetSetting") = False And isEditableParam("allEditable") = False) Then Exit Sub
         ' With no row selected, SelectedIndices(0) throws and the empty Catch ends the handler, so
         ' no menu appears.
         Try
-            If e1.Button = Windows.Forms.MouseButtons.Right Then
+            If e.Button = Windows.Forms.MouseButtons.Right Then
                 'listbox1にアイテムが選択されている場合
                 Dim selectedIndex As Integer = listPosXY.SelectedIndices(0)
                 ' Row 3 gives "exeFlag3", the same ident that ItemCheck writes for that row.
@@ -65,7 +65,7 @@ Partial Public Class NormalForm
                     ContextParamName.MenuItems.Add(typeInfoMenuStr) 'メニューを追加
                     ContextParamName.MenuItems.Add(identInfoMenuStr) 'メニューを追加
                 End If
-                ContextParamName.Show(listPosXY, New System.Drawing.Point(e1.X, e1.Y))
+                ContextParamName.Show(listPosXY, New System.Drawing.Point(e.X, e.Y))
             End If
         Catch
         End Try
@@ -78,8 +78,6 @@ Partial Public Class NormalForm
 
 
     Private Sub listPosXY_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles listPosXY.ItemCheck
-        Dim tag1 As Integer
-
         ' While loading (_itemCheckFlag 0) or updating (_updateFlag 1), the rights check is
         ' skipped so RefreshPosXYList can set check states from stored exeFlag values.
         If _itemCheckFlag = 0 Or _updateFlag = 1 Then
@@ -100,8 +98,7 @@ Partial Public Class NormalForm
             set_UnitDataN("exeFlag" & e.Index.ToString, ON_)
         End If
 
-        tag1 = CInt(Me.listIndexTarget)
-        If tag1 = e.Index Then
+        If listIndexTarget = e.Index Then
             ' These controls follow the new state, which is the inverse of the old Checked value,
             ' so they end up enabled only when the row becomes checked. This matches
             ' RefreshPosXYList.
@@ -457,7 +454,6 @@ Partial Public Class NormalForm
         Dim assignment As String
         Dim pair() As String
         assignments = assignmentData.Split(";"c)
-        assignment = ""
         For Each assignment In assignments
             pair = assignment.Split(":"c)
             If pair(0) = Ident Then

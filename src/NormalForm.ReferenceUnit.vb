@@ -1,4 +1,3 @@
-Imports FZ
 Imports FZ_FormBase
 Imports ProcItemForm
 Partial Public Class NormalForm

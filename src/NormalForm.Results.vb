@@ -11,7 +11,7 @@ Partial Public Class NormalForm
         Dim sceneNo As Integer
         Dim unitNo As Integer
         Dim unit As String
-        Dim _machineType As Integer
+        Dim machineType As Integer
 
         sceneNo = UnitDataN("sceneNo")
         unitNo = UnitDataN("unitNo")
@@ -25,14 +25,14 @@ Partial Public Class NormalForm
         End If
 
         If (unit = STAGEDATA_NAME Or unit = ROBOTDATA_NAME) Then
-            _machineType = UnitDataN("machineType")
+            machineType = UnitDataN("machineType")
         Else
-            _machineType = -1
+            machineType = -1
         End If
 
         ' Machine types 0 and 7 give rotation 0. Any other type gives rotation 1, including -1,
         ' used when the referenced unit is neither stage nor robot data.
-        If (_machineType = STAGE_XY Or _machineType = STAGE_XORY) Then
+        If (machineType = STAGE_XY Or machineType = STAGE_XORY) Then
             rotation = 0  ' なし
         Else
             rotation = 1  ' あり
@@ -103,7 +103,7 @@ Partial Public Class NormalForm
         Dim totalDataNum As Integer
         Dim samplingType As Integer
         Dim displayMode As Integer  ' 表示モード  0:カメラ移動量　1:機体移動量
-        Dim valueStr As Double
+        Dim value As Double
         '表示モード用ワーク
         Dim posStdX As Double = 0
         Dim posStdY As Double = 0
@@ -111,13 +111,13 @@ Partial Public Class NormalForm
         '現在リストビュー内の先頭ｲﾝﾃﾞｯｸｽ、選択行のｲﾝﾃﾞｯｸｽ、列数  -1で初期化
         Dim topIndex As Integer = -1
         Dim selectIndex As Integer = -1
-        Dim selectSubIndex As String = String.Empty
+        Dim selectSubText As String = String.Empty
         Dim colNum As Integer
         Dim endCondition As Integer
         Dim rotDivNum As Integer = 0
         Dim machineType As Integer
         Dim moveAxis As Integer
-        Dim rotation_ As Integer
+        Dim rotation As Integer
 
         itemCount = lstSamplingData.Items.Count
 
@@ -129,7 +129,7 @@ Partial Public Class NormalForm
             '選択アイテムの処理を追加した（サブデータが一致したら選択行を保持する）
             If (lstSamplingData.SelectedItems.Count > 0) Then
                 selectIndex = lstSamplingData.SelectedItems(0).Index
-                selectSubIndex = lstSamplingData.SelectedItems(0).SubItems(1).Text
+                selectSubText = lstSamplingData.SelectedItems(0).SubItems(1).Text
             End If
         End If
 
@@ -152,7 +152,7 @@ Partial Public Class NormalForm
             rotDivNum = UnitDataN("errorCalMax")      ' 回転終了誤差
         End If
         samplingType = UnitDataN("samplingType")
-        GetMachineRotation(rotation_)
+        GetMachineRotation(rotation)
 
         '縦列又は横列ステージの時処理追加
         machineType = UnitDataN("machineType")
@@ -168,7 +168,7 @@ Partial Public Class NormalForm
         End If
 
         'オリジナルデータの確認
-        If samplingType = 0 And rotation_ = 1 Then   ' オリジナル拡張 か つ　回転感度あり
+        If samplingType = 0 And rotation = 1 Then   ' オリジナル拡張 か つ　回転感度あり
             paraCount = 1
         Else
             paraCount = 0
@@ -181,14 +181,14 @@ Partial Public Class NormalForm
             rotCount = 1
         End If
         lastRotNum = rotCount
-        If (rotation_ = 1) Then
+        If (rotation = 1) Then
             lastRotNum = lastRotNum + 1
         End If
         ' The second standard row exists only when paraCount is 1, that is samplingType 0 with
         ' rotation on.
         lastStdNum = lastRotNum + paraCount
         totalDataNum = lastStdNum + lastParaNum
-        If rotation_ = 0 Then    '感度なし
+        If rotation = 0 Then    '感度なし
             ' With rotation off, paraCount is 0 and lastRotNum equals rotCount, so colNum equals
             ' totalDataNum and the list ends at the last parallel row.
             colNum = lastParaNum + rotCount + paraCount
@@ -230,7 +230,7 @@ Partial Public Class NormalForm
                 End If
             ElseIf (i <= lastRotNum) Then
                 ' 2度目以降の Rotation処理
-                If (rotation_ = 1) Then
+                If (rotation = 1) Then
                     dspItem.SubItems.Add(GetText("firstRotationPos") + (i - rotCount).ToString("0"))
                     imageType = "rotFirst"
                     samplingNo = i - rotCount - 1
@@ -238,7 +238,7 @@ Partial Public Class NormalForm
                 End If
             ElseIf (i <= lastStdNum) Then
                 ' オリジナル処理
-                If samplingType = 0 And rotation_ = 1 Then
+                If samplingType = 0 And rotation = 1 Then
                     dspItem.SubItems.Add(GetText("standardPos"))
                     imageType = "std"
                     samplingNoTxt = ""
@@ -249,7 +249,7 @@ Partial Public Class NormalForm
                 imageType = "para"
                 samplingNo = i - lastStdNum - 1
                 samplingNoTxt = samplingNo.ToString("00")
-            ElseIf rotation_ = 1 Then ' 回転感度 = あり
+            ElseIf rotation = 1 Then ' 回転感度 = あり
                 ' 回転画像
                 dspItem.SubItems.Add(GetText("rotationPos") + (i - totalDataNum).ToString("0"))
                 imageType = "rot"
@@ -262,7 +262,7 @@ Partial Public Class NormalForm
             ' Keys are image type, field, two-digit sampling number, underscore and data number.
             ' Standard rows have no number, e.g. "stdFirstDistanceX_1" next to
             ' "paraDistanceX03_1".
-            valueStr = UnitDataN(imageType + "DistanceX" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
+            value = UnitDataN(imageType + "DistanceX" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
             ' In camera display mode the stored value is added to the X of the latest standard
             ' row. Row 0 sets the base for the first parallel and rotation rows, and the second
             ' standard row, when present, resets it for the rows after it, so the row order must
@@ -270,46 +270,46 @@ Partial Public Class NormalForm
             ' stored values as they are.
             If displayMode = 0 Then     'カメラ
                 If (i = 0) Then
-                    posStdX = valueStr
+                    posStdX = value
                 ElseIf (i <= lastRotNum) Then
-                    valueStr += posStdX
+                    value += posStdX
                 ElseIf (i <= lastStdNum) Then
-                    posStdX = valueStr
+                    posStdX = value
                 Else
-                    valueStr += posStdX
+                    value += posStdX
                 End If
             End If
-            dspItem.SubItems.Add((valueStr).ToString("0.0000"))
+            dspItem.SubItems.Add(value.ToString("0.0000"))
             ' Column4 DistanceY
-            valueStr = UnitDataN(imageType + "DistanceY" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
+            value = UnitDataN(imageType + "DistanceY" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
             If displayMode = 0 Then     'カメラ
                 If (i = 0) Then
-                    posStdY = valueStr
+                    posStdY = value
                 ElseIf (i <= lastRotNum) Then
-                    valueStr += posStdY
+                    value += posStdY
                 ElseIf (i <= lastStdNum) Then
-                    posStdY = valueStr
+                    posStdY = value
                 Else
-                    valueStr += posStdY
+                    value += posStdY
                 End If
             End If
-            dspItem.SubItems.Add((valueStr).ToString("0.0000"))
+            dspItem.SubItems.Add(value.ToString("0.0000"))
 
             ' Column5 Theta
-            If (rotation_ = 1) Then
-                valueStr = UnitDataN(imageType + "Theta" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
+            If (rotation = 1) Then
+                value = UnitDataN(imageType + "Theta" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
                 If displayMode = 0 Then     'カメラ
                     If (i = 0) Then
-                        posStdT = valueStr
+                        posStdT = value
                     ElseIf (i <= lastRotNum) Then
-                        valueStr += posStdT
+                        value += posStdT
                     ElseIf (i <= lastStdNum) Then
-                        posStdT = valueStr
+                        posStdT = value
                     Else
-                        valueStr += posStdT
+                        value += posStdT
                     End If
                 End If
-                dspItem.SubItems.Add((valueStr).ToString("0.0000"))
+                dspItem.SubItems.Add(value.ToString("0.0000"))
             Else
                 ' Without rotation the theta column shows zero and no theta key is read.
                 dspItem.SubItems.Add("0.0000")
@@ -317,12 +317,12 @@ Partial Public Class NormalForm
 
             ' Column6 CameraX
             dspItem.SubItems.Add("")
-            valueStr = UnitDataN(imageType + "CameraX" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
-            dspItem.SubItems.Add((valueStr).ToString("0.0000"))
+            value = UnitDataN(imageType + "CameraX" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
+            dspItem.SubItems.Add(value.ToString("0.0000"))
 
             ' Column7 CameraY
-            valueStr = UnitDataN(imageType + "CameraY" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
-            dspItem.SubItems.Add((valueStr).ToString("0.0000"))
+            value = UnitDataN(imageType + "CameraY" + samplingNoTxt + "_" + CInt(valDataNo.Value).ToString())
+            dspItem.SubItems.Add(value.ToString("0.0000"))
         Next
 
         If lstSamplingData.Items.Count > 0 Then
@@ -342,7 +342,7 @@ Partial Public Class NormalForm
                 If (selectIndex >= 0) Then
                     ' The selection is kept only if the row at the same index still carries the
                     ' same position label in SubItems(1).
-                    If lstSamplingData.Items(selectIndex).SubItems(1).Text = selectSubIndex Then
+                    If lstSamplingData.Items(selectIndex).SubItems(1).Text = selectSubText Then
                         lstSamplingData.Items(selectIndex).Selected = True
                         lstSamplingData.Items(selectIndex).Focused = True
                     End If

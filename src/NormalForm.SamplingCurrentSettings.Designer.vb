@@ -679,7 +679,7 @@ Partial Public Class NormalForm
         Me.grpThisCalibSetting.FrameWidth = 2
         Me.grpThisCalibSetting.Location = New System.Drawing.Point(13, 130)
         Me.grpThisCalibSetting.Name = "grpThisCalibSetting"
-        Me.grpThisCalibSetting.Size = New System.Drawing.Size(355, Me.ROT_HEIGHT)
+        Me.grpThisCalibSetting.Size = New System.Drawing.Size(355, ROT_HEIGHT)
         Me.grpThisCalibSetting.TabIndex = 8
         Me.grpThisCalibSetting.TextIdent = "grpThisCalibSetting"
         Me.grpThisCalibSetting.TitleColor = System.Drawing.Color.Black

@@ -72,7 +72,7 @@ Public Class ViewRangeDetailSetting
     Public Overrides Function UpdateTargetData() As Integer
         ' 変更結果を反映 20110524
         Me.imgMain.Refresh()
-
+        Return 0
     End Function
 
     Public Sub ControlRefresh()
@@ -308,7 +308,7 @@ Public Class ViewRangeDetailSetting
 
     End Sub
 
-    Private Sub chkIntImage_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkInputImage.CheckStateChanged
+    Private Sub chkInputImage_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkInputImage.CheckStateChanged
         RefreshSubNo()
 
     End Sub
