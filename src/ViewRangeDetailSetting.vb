@@ -7,7 +7,7 @@ Public Class ViewRangeDetailSetting
     Private Const DISP_STR_MAX As Integer = 23
 
     Dim bak_dispDataNo As Double
-    Dim bak_unitNoDetection(7) As Double
+    Dim bak_unitNoDetection(CAMERA_MAX - 1) As Double
     Dim bak_lowerRange As Double
     Dim bak_upperRange As Double
     Dim bak_figure0Data(0) As Integer
