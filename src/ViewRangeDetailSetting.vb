@@ -1,7 +1,7 @@
 Public Class ViewRangeDetailSetting
 
     ''' <summary>
-    ''' Must stay equal to the number of bak_figureNData fields and the size of bak_unitNoDetection.
+    ''' Must stay equal to the number of bak_figureNData fields.
     ''' </summary>
     Private Const CAMERA_MAX As Integer = 8
     Private Const DISP_STR_MAX As Integer = 23
